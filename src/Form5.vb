@@ -63,9 +63,9 @@ Public Class Form5
         If Form3.rbm.Checked Then
             If kioku = countm Then
                 toukou()
-                ' The next target is the base times (posts made + 1). With kioku2 30 and no post
-                ' at start, posts happen at minutes 30, 60 and 90.
-                kioku = kioku2 + kioku2 * toukoukaisu
+                ' The next target is one base step after this one, so with kioku2 30 posts happen
+                ' at minutes 30, 60 and 90, whether or not one was made at the start.
+                kioku = kioku + kioku2
             End If
         ElseIf Form3.rbh.Checked Then
             ' counth holds the same value for 60 ticks, so tcounth stops a second post until the
@@ -73,7 +73,7 @@ Public Class Form5
             If tcounth = 0 Then
                 If kioku = counth Then
                     toukou()
-                    kioku = kioku2 + kioku2 * toukoukaisu
+                    kioku = kioku + kioku2
                     tcounth = 1
                 End If
             End If
@@ -81,7 +81,7 @@ Public Class Form5
             If tcounth = 0 Then
                 If kioku = countd Then
                     toukou()
-                    kioku = kioku2 + kioku2 * toukoukaisu
+                    kioku = kioku + kioku2
                     tcounth = 1
                 End If
             End If
@@ -90,7 +90,7 @@ Public Class Form5
             If tcounth = 0 Then
                 If kioku = countw Then
                     toukou()
-                    kioku = kioku2 + kioku2 * toukoukaisu
+                    kioku = kioku + kioku2
                     tcounth = 1
                 End If
             End If
