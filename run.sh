@@ -1,6 +1,7 @@
 #!/usr/bin/env bash
 # Builds the program and starts the stand-in server (stubs/Server) that answers for the item search
-# service and the FC2 blog; http_proxy points the program at it.
+# service and the FC2 blog; http_proxy points the program and the test runner at it (the builds and
+# their NuGet restores run without it).
 #   bash run.sh test    build, then run the tests under Xvfb
 #   bash run.sh start   build, then start the program
 set -eu
@@ -12,7 +13,7 @@ log=$(mktemp)
 mono stubs/Server/bin/Debug/net48/Server.exe "$port" >"$log" 2>&1 &
 pids=$!
 trap 'kill $pids 2>/dev/null || true' EXIT
-export http_proxy=http://127.0.0.1:$port no_proxy=
+proxy="http_proxy=http://127.0.0.1:$port no_proxy="
 case "${1:-}" in
 test)
     dotnet build tests/Tests.vbproj -nologo -v q
@@ -23,15 +24,16 @@ test)
     fi
     sleep 2
     runner=${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe
-    STANDIN_LOG=$log mono "$runner" tests/bin/Debug/net48/Tests.dll -parallel none -noshadow | tee "$log.tests"
+    env $proxy STANDIN_LOG="$log" mono "$runner" tests/bin/Debug/net48/Tests.dll -parallel none -noshadow | tee "$log.tests"
+    status=${PIPESTATUS[0]}
     grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*, Skipped: [0-9]*' "$log.tests" |
         awk -F'[:,] *' '{ print $2 - $4 - $6 - $8 " passed, " $4 + $6 " failed, " $8 " skipped" }'
-    exit "${PIPESTATUS[0]}"
+    exit "$status"
     ;;
 start)
     dotnet build src/WindowsApplication1.vbproj -nologo -v q
     echo "stand-in server log: $log"
-    mono src/bin/Debug/net48/WindowsApplication1.exe
+    env $proxy mono src/bin/Debug/net48/WindowsApplication1.exe
     ;;
 *)
     echo "usage: bash run.sh test|start" >&2
