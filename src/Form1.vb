@@ -90,9 +90,9 @@ Public Class Form1
             If unkey.Text = "" Then
                 unkeyword = ""
             Else
-                ' EscapeUriString percent-encodes the Japanese text and spaces so the words can go
-                ' into the URL.
-                url2 = System.Uri.EscapeUriString(unkey.Text)
+                ' EscapeDataString percent-encodes the Japanese text, spaces and the query's own
+                ' delimiters (& + # =) so the words go into the URL as one value.
+                url2 = System.Uri.EscapeDataString(unkey.Text)
                 unkeyword = "&NGKeyword=" & url2
             End If
 
@@ -108,7 +108,7 @@ Public Class Form1
             ' range.
             Hit = "&hits=" & num.Text
 
-            url = System.Uri.EscapeUriString(key.Text)
+            url = System.Uri.EscapeDataString(key.Text)
             keyword = "&keyword=" & url
 
             ' This is the first parameter after "?", so it has no leading "&". Every other piece

@@ -171,6 +171,7 @@ Public Class Form5
         tstart.Enabled = False
         Button3.Enabled = True
         Button4.Enabled = False
+        Button4.Text = "一時停止"
         ' Clearing kiokuc makes the first tick of the next run capture kioku2 again.
         kiokuc = 0
         kioku2 = 0

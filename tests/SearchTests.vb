@@ -53,6 +53,12 @@ Public Class SearchTests
     End Sub
 
     <Fact>
+    Public Sub QueryDelimitersInTheKeywordAreSentAsPartOfIt()
+        Search("紅茶+コーヒー")
+        Assert.Contains("&keyword=紅茶+コーヒー&affiliateId=", ServerLog().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Last())
+    End Sub
+
+    <Fact>
     Public Sub PriceBoxesTakeOnlyDigitsAndBackspace()
         For Each box In {Form1.min, Form1.max}
             For Each key In {"a"c, "5"c, ChrW(8)}
