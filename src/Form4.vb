@@ -35,7 +35,7 @@ Public Class Form4
 
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles text4.TextChanged, title1.TextChanged, title2.TextChanged, title3.TextChanged, text2.TextChanged, title4.TextChanged, title5.TextChanged, title6.TextChanged, text5.TextChanged, text6.TextChanged, text1.TextChanged, text3.TextChanged
+    Private Sub slots_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles text4.TextChanged, title1.TextChanged, title2.TextChanged, title3.TextChanged, text2.TextChanged, title4.TextChanged, title5.TextChanged, title6.TextChanged, text5.TextChanged, text6.TextChanged, text1.TextChanged, text3.TextChanged
 
     End Sub
 
@@ -157,35 +157,35 @@ Public Class Form4
         info()
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles yoyaku2.Click
+    Private Sub yoyaku2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles yoyaku2.Click
         Form5.ListBox1.Items.Add(Me.title2.Text)
 
         Form5.ListBox2.Items.Add(Me.text2.Text)
         info()
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles yoyaku3.Click
+    Private Sub yoyaku3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles yoyaku3.Click
         Form5.ListBox1.Items.Add(Me.title3.Text)
 
         Form5.ListBox2.Items.Add(Me.text3.Text)
         info()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles yoyaku4.Click
+    Private Sub yoyaku4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles yoyaku4.Click
         Form5.ListBox1.Items.Add(Me.title4.Text)
 
         Form5.ListBox2.Items.Add(Me.text4.Text)
         info()
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles yoyaku5.Click
+    Private Sub yoyaku5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles yoyaku5.Click
         Form5.ListBox1.Items.Add(Me.title5.Text)
 
         Form5.ListBox2.Items.Add(Me.text5.Text)
         info()
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles yoyaku6.Click
+    Private Sub yoyaku6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles yoyaku6.Click
         Form5.ListBox1.Items.Add(Me.title6.Text)
 
         Form5.ListBox2.Items.Add(Me.text6.Text)
@@ -201,7 +201,7 @@ Public Class Form4
     ''' The six pairs are appended in slot order 1 to 6, which keeps both lists aligned. Empty slots
     ''' are queued as empty strings.
     ''' </summary>
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Form5.ListBox1.Items.Add(Me.title1.Text)
 
         Form5.ListBox2.Items.Add(Me.text1.Text)

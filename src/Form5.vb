@@ -121,7 +121,7 @@ Public Class Form5
         ' post after the last item never happens.
         kiziidou()
     End Sub
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tstart.Click
+    Private Sub tstart_Click(ByVal sender As Object, ByVal e As EventArgs) Handles tstart.Click
         If tstart.Text = "投稿を停止する" Then
             syuuryou()
         Else
@@ -191,7 +191,7 @@ Public Class Form5
             ListBox2.Items.RemoveAt(0)
         End If
     End Sub
-    Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ssakuzyo.Click
+    Private Sub ssakuzyo_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ssakuzyo.Click
         Dim select_index = 0
         select_index = ListBox1.SelectedIndex
         If select_index = -1 Then
@@ -212,7 +212,7 @@ Public Class Form5
             info.Text = Now + "　アイテムをすべて削除しました。"
         End If
     End Sub
-    Private Sub Button2_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click
         If ListBox1.SelectedItem <> "" Then
             Dim soeo As Integer
             Dim soet As String
@@ -245,7 +245,7 @@ Public Class Form5
         End If
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
         If ListBox1.SelectedItem <> "" Then
             Dim soeo As Integer
             Dim soet As String
