@@ -7,9 +7,7 @@ Public Class Form1
     ''' keyword, then keyword length, then price range, and only the first failure is reported.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim url As Object
-        Dim xh As Object
-        Dim url2 As Object
+        Dim parser As Object
         Dim unkeyword As Object = ""
         Dim sort2 As Object = ""
         Dim shopcode As Object = ""
@@ -57,9 +55,9 @@ Public Class Form1
 
             Dim minp As Object = ""
             Dim maxp As Object = ""
-            Dim httpheader7 As Object
+            Dim requestUrl As Object
             Dim sortedPar As Object = ""
-            Dim Alter As Object = ""
+            Dim Affiliate As Object = ""
             Dim Hit As Object = ""
             Dim DeveloperP As Object = ""
             Dim UrlHead As Object = ""
@@ -86,14 +84,13 @@ Public Class Form1
                 sortedPar = "-affiliateRate"
             End If
 
-            Alter = "&affiliateId=XXXXAFRIXXXX"
+            Affiliate = "&affiliateId=XXXXAFRIXXXX"
             If unkey.Text = "" Then
                 unkeyword = ""
             Else
                 ' EscapeDataString percent-encodes the Japanese text, spaces and the query's own
                 ' delimiters (& + # =) so the words go into the URL as one value.
-                url2 = System.Uri.EscapeDataString(unkey.Text)
-                unkeyword = "&NGKeyword=" & url2
+                unkeyword = "&NGKeyword=" & System.Uri.EscapeDataString(unkey.Text)
             End If
 
             If shop.Text = "" Then
@@ -108,8 +105,7 @@ Public Class Form1
             ' range.
             Hit = "&hits=" & num.Text
 
-            url = System.Uri.EscapeDataString(key.Text)
-            keyword = "&keyword=" & url
+            keyword = "&keyword=" & System.Uri.EscapeDataString(key.Text)
 
             ' This is the first parameter after "?", so it has no leading "&". Every other piece
             ' starts with "&".
@@ -155,19 +151,19 @@ Public Class Form1
             Form4.Close()
             form2.Close()
 
-            httpheader7 = UrlHead & DeveloperP & keyword & Alter & unkeyword & shopcode & Hit & sort2 & minp & maxp & availability & imageflag & carrier
-            ' With async False, Load blocks until the whole response is parsed, so xh.XML is
+            requestUrl = UrlHead & DeveloperP & keyword & Affiliate & unkeyword & shopcode & Hit & sort2 & minp & maxp & availability & imageflag & carrier
+            ' With async False, Load blocks until the whole response is parsed, so parser.XML is
             ' complete when it is read. resolveExternals False stops the parser from fetching
             ' external DTDs or entities. Load returns False on a network or parse failure.
-            xh = CreateObject("MSXML2.DOMDocument")
-            xh.async = False
-            xh.resolveExternals = False
-            If xh.Load(httpheader7) = False Then
+            parser = CreateObject("MSXML2.DOMDocument")
+            parser.async = False
+            parser.resolveExternals = False
+            If parser.Load(requestUrl) = False Then
                 MsgBox("アクセスできませんでした")
             Else
-                form2.TextBox1.Text = xh.XML
+                form2.TextBox1.Text = parser.XML
                 form2.Show()
-                Form4.TextBox1.Text = httpheader7
+                Form4.TextBox1.Text = requestUrl
                 Form4.Show()
             End If
         End If
