@@ -42,7 +42,6 @@ Public Class Form4
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         form2.Close()
         Dim p As Object
-        p = 0
         ' With late binding, the label text is converted to a number before adding, so "3" gives
         ' 4. The label must hold a number here, which the designer's "－" placeholder does not.
         p = nowpage.Text + 1
@@ -100,7 +99,6 @@ Public Class Form4
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         form2.Close()
         Dim p As Object
-        p = 0
         ' This mirrors Button7_Click with the step reversed: "4" gives 3, and Forward can only be
         ' re-enabled here.
         p = nowpage.Text - 1
