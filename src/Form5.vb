@@ -28,13 +28,9 @@ Public Class Form5
     ''' counth 23, the day test still sees 23 and passes, and only then does counth become 24.
     ''' </summary>
     Private Sub timecount()
-        Dim nextw
-        Dim nexth = 0
-        nexth = counth + 1
-        Dim nextd = 0
-        nextd = countd + 1
-        nextw = 0
-        nextw = countw + 1
+        Dim nexth = counth + 1
+        Dim nextd = countd + 1
+        Dim nextw = countw + 1
         If countd = 7 * nextw - 1 AndAlso counth = 24 * nextd - 1 AndAlso countm = 60 * nexth - 1 Then
             countw = countw + 1
             ' Clearing tcounth at each boundary lets the hour, day and week modes post once for
@@ -99,22 +95,17 @@ Public Class Form5
     Private Sub toukou()
         Dim Proxy As ProxtFc2
         Dim Article As content
-        Dim strUrl As String
-        Dim ID1 As String = TextBox1.Text
-        Dim blogid As String = TextBox1.Text
-        Dim PASS As String = TextBox2.Text
-        Dim titlestr As String = title.Text
-        ' The signature is appended after two HTML line breaks.
-        Dim honbunstr As String = honbun.Text + "<br><br>" + syomei.Text
+        Dim postid As String
         Proxy = CookComputing.XmlRpc.XmlRpcProxyGen.Create(GetType(ProxtFc2))
         Article.dateCreated = Now
-        Article.title = titlestr
-        Article.description = honbunstr
+        Article.title = title.Text
+        ' The signature is appended after two HTML line breaks.
+        Article.description = honbun.Text + "<br><br>" + syomei.Text
 
         ' The same TextBox1 value is sent as both the user and the blog id, and True is passed as
         ' the last argument.
-        strUrl = Proxy.newPost(ID1, blogid, PASS, Article, True).ToString
-        Console.WriteLine(strUrl)
+        postid = Proxy.newPost(TextBox1.Text, TextBox1.Text, TextBox2.Text, Article, True)
+        Console.WriteLine(postid)
         info.Text = Now + "　投稿しました。"
         toukoukaisu = toukoukaisu + 1
         ' This loads the next queued item, or stops the session when the queue is empty. So the
@@ -192,8 +183,7 @@ Public Class Form5
         End If
     End Sub
     Private Sub ssakuzyo_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ssakuzyo.Click
-        Dim select_index = 0
-        select_index = ListBox1.SelectedIndex
+        Dim select_index = ListBox1.SelectedIndex
         If select_index = -1 Then
             MsgBox("何も選択されていません")
         Else
@@ -214,30 +204,30 @@ Public Class Form5
     End Sub
     Private Sub Button2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button2.Click
         If ListBox1.SelectedItem <> "" Then
-            Dim soeo As Integer
-            Dim soet As String
-            Dim soen As String
-            soeo = ListBox1.SelectedIndex
-            If soeo = ListBox1.Items.Count - 1 Then
+            Dim select_index As Integer
+            Dim select_title As String
+            Dim select_honbun As String
+            select_index = ListBox1.SelectedIndex
+            If select_index = ListBox1.Items.Count - 1 Then
                 MsgBox("末尾のアイテムが選択されています")
             Else
-                ListBox2.SelectedIndex = soeo
+                ListBox2.SelectedIndex = select_index
 
                 ' Both texts are read before removal, since RemoveAt shifts the later items.
                 ' Reinserting one slot lower swaps the pair with its neighbour.
-                soet = ListBox1.SelectedItem
-                soen = ListBox2.SelectedItem
+                select_title = ListBox1.SelectedItem
+                select_honbun = ListBox2.SelectedItem
 
-                ListBox1.Items.RemoveAt(soeo)
-                ListBox2.Items.RemoveAt(soeo)
-                ListBox1.Items.Insert(soeo + 1, soet)
-                ListBox2.Items.Insert(soeo + 1, soen)
+                ListBox1.Items.RemoveAt(select_index)
+                ListBox2.Items.RemoveAt(select_index)
+                ListBox1.Items.Insert(select_index + 1, select_title)
+                ListBox2.Items.Insert(select_index + 1, select_honbun)
 
 
                 ' Each assignment fires the mirrored SelectedIndexChanged handlers, which settle
                 ' because the index is already equal.
-                ListBox1.SelectedIndex = soeo + 1
-                ListBox2.SelectedIndex = soeo + 1
+                ListBox1.SelectedIndex = select_index + 1
+                ListBox2.SelectedIndex = select_index + 1
 
             End If
         Else
@@ -247,24 +237,24 @@ Public Class Form5
 
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
         If ListBox1.SelectedItem <> "" Then
-            Dim soeo As Integer
-            Dim soet As String
-            Dim soen As String
-            soeo = ListBox1.SelectedIndex
-            If soeo = 0 Then
+            Dim select_index As Integer
+            Dim select_title As String
+            Dim select_honbun As String
+            select_index = ListBox1.SelectedIndex
+            If select_index = 0 Then
                 MsgBox("先頭のアイテムが選択されています")
             Else
-                ListBox2.SelectedIndex = soeo
-                soet = ListBox1.SelectedItem
-                soen = ListBox2.SelectedItem
+                ListBox2.SelectedIndex = select_index
+                select_title = ListBox1.SelectedItem
+                select_honbun = ListBox2.SelectedItem
 
-                ListBox1.Items.RemoveAt(soeo)
-                ListBox2.Items.RemoveAt(soeo)
-                ListBox1.Items.Insert(soeo - 1, soet)
-                ListBox2.Items.Insert(soeo - 1, soen)
+                ListBox1.Items.RemoveAt(select_index)
+                ListBox2.Items.RemoveAt(select_index)
+                ListBox1.Items.Insert(select_index - 1, select_title)
+                ListBox2.Items.Insert(select_index - 1, select_honbun)
 
-                ListBox1.SelectedIndex = soeo - 1
-                ListBox2.SelectedIndex = soeo - 1
+                ListBox1.SelectedIndex = select_index - 1
+                ListBox2.SelectedIndex = select_index - 1
 
             End If
         Else
