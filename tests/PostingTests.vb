@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>Jobs 7 to 10: the queue, the interval settings, posting on the timer and pausing.</summary>
+''' <summary>The queue, the interval settings, posting on the timer and pausing.</summary>
 Public Class PostingTests
     Inherits FormsTest
 

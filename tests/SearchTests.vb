@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>Jobs 1 to 6: search, price boxes, paging and reserving, with the rules they rest on.</summary>
+''' <summary>Search, price boxes, paging and reserving, with the rules they rest on.</summary>
 Public Class SearchTests
     Inherits FormsTest
 
